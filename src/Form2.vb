@@ -39,14 +39,14 @@ Public Class Form2
                 drTemp(0) = Mid(Key, 2, 1)
                 drTemp(1) = Mid(Key, 3, 1)
                 drTemp(2) = bTemp
-                ' Every cell starts black. Highlighted cells turn yellow and nothing here turns
-                ' them back.
+                ' Every cell starts black. Highlighted cells turn yellow until Reset turns them
+                ' back.
                 bTemp.Text = ""
                 bTemp.ForeColor = Color.Black
                 bTemp.BackColor = Color.Black
-                ' For b23, X=2 and Y=3, so ID = 3*9+2 = 29. AddFunction rebuilds this with
-                ' EkranX*9+EkranY, so both formulas must change together.
-                drTemp(3) = (CInt(drTemp(1)) * 9) + CInt(drTemp(0))
+                ' For b23, X=2 and Y=3, so ID = 3*10+2 = 32. AddFunction rebuilds this with
+                ' EkranX*10+EkranY, so both formulas must change together.
+                drTemp(3) = (CInt(drTemp(1)) * 10) + CInt(drTemp(0))
                 ' Rows are only appended, so DatatableID equals the row's index. AddFunction
                 ' relies on this when it writes through Rows(r).
                 drTemp(4) = Keyi
@@ -69,6 +69,16 @@ Public Class Form2
         temizle()
     End Sub
     Sub temizle()
+        ' Back to the loaded state: every cell black with no camera, and no camera rows, so the
+        ' next camera gets ID 1.
+        Dim drTemp As DataRow
+        For Each drTemp In dtFormControls.Rows
+            Dim bTemp As Button = DirectCast(drTemp(2), Button)
+            bTemp.Text = ""
+            bTemp.BackColor = Color.Black
+            drTemp(5) = ""
+        Next
+        dtTumKameralar.Clear()
     End Sub
 
     ''' <summary>
@@ -93,13 +103,13 @@ Public Class Form2
             ' list.
             nSatir = CInt(TextBox1.Text)
             nSutun = CInt(TextBox2.Text)
-            ' The view is sorted by ID ascending. p is 1 with no cameras, otherwise the smallest
-            ' existing ID.
-            dv1 = New DataView(dtTumKameralar, "", "ID", DataViewRowState.CurrentRows)
+            ' The view is sorted by ID descending. p is 1 with no cameras, otherwise the highest
+            ' existing ID plus one.
+            dv1 = New DataView(dtTumKameralar, "", "ID Desc", DataViewRowState.CurrentRows)
             If dv1.Count = 0 Then
                 p = 1
             Else
-                p = CInt(dv1.Item(0)(2))
+                p = CInt(dv1.Item(0)(2)) + 1
             End If
             Dim drd As DataRow = dtTumKameralar.NewRow
             drd(0) = nSatir
@@ -118,8 +128,8 @@ Public Class Form2
                     EkranY = Iterasyon + nSatir
                     EkranX = VariableY + nSutun
                     ' EkranY is the button-name row and EkranX the column. For X=2 and Y=3 this
-                    ' gives 3*9+2 = 29, which is button b23.
-                    IDSearch = (EkranX * 9) + EkranY
+                    ' gives 3*10+2 = 32, which is button b23.
+                    IDSearch = (EkranX * 10) + EkranY
                     dv = New DataView(dtFormControls, "ID=" & IDSearch, "", DataViewRowState.CurrentRows)
                     bTempO = DirectCast(dv.Item(0)(2), Button)
                     r = CInt(dv.Item(0)(4))
@@ -145,7 +155,7 @@ Public Class Form2
                     tmpstr2 = ""
                     EkranY = Iterasyon + nSatir
                     EkranX = VariableY + nSutun
-                    IDSearch = (EkranX * 9) + EkranY
+                    IDSearch = (EkranX * 10) + EkranY
                     dv = New DataView(dtFormControls, "ID=" & IDSearch, "", DataViewRowState.CurrentRows)
                     bTempO = DirectCast(dv.Item(0)(2), Button)
                     r = CInt(dv.Item(0)(4))
@@ -165,11 +175,11 @@ Public Class Form2
             Iterasyon = 0
             nSatir = CInt(TextBox1.Text)
             nSutun = CInt(TextBox2.Text)
-            dv1 = New DataView(dtTumKameralar, "", "ID", DataViewRowState.CurrentRows)
+            dv1 = New DataView(dtTumKameralar, "", "ID Desc", DataViewRowState.CurrentRows)
             If dv1.Count = 0 Then
                 p = 1
             Else
-                p = CInt(dv1.Item(0)(2))
+                p = CInt(dv1.Item(0)(2)) + 1
             End If
             Dim dr As DataRow = dtTumKameralar.NewRow
             dr(0) = nSatir
@@ -186,7 +196,7 @@ Public Class Form2
                     tmpstr2 = ""
                     EkranY = Iterasyon + nSatir
                     EkranX = VariableY + nSutun
-                    IDSearch = (EkranX * 9) + EkranY
+                    IDSearch = (EkranX * 10) + EkranY
                     dv = New DataView(dtFormControls, "ID=" & IDSearch, "", DataViewRowState.CurrentRows)
                     bTempO = DirectCast(dv.Item(0)(2), Button)
                     r = CInt(dv.Item(0)(4))
@@ -208,11 +218,11 @@ Public Class Form2
             Iterasyon = 0
             nSatir = CInt(TextBox1.Text)
             nSutun = CInt(TextBox2.Text)
-            dv1 = New DataView(dtTumKameralar, "", "ID", DataViewRowState.CurrentRows)
+            dv1 = New DataView(dtTumKameralar, "", "ID Desc", DataViewRowState.CurrentRows)
             If dv1.Count = 0 Then
                 p = 1
             Else
-                p = CInt(dv1.Item(0)(2))
+                p = CInt(dv1.Item(0)(2)) + 1
             End If
             Dim drd As DataRow = dtTumKameralar.NewRow
             drd(0) = nSatir
@@ -228,7 +238,7 @@ Public Class Form2
                     tmpstr2 = ""
                     EkranY = Iterasyon + nSatir
                     EkranX = VariableY + nSutun
-                    IDSearch = (EkranX * 9) + EkranY
+                    IDSearch = (EkranX * 10) + EkranY
                     dv = New DataView(dtFormControls, "ID=" & IDSearch, "", DataViewRowState.CurrentRows)
                     bTempO = DirectCast(dv.Item(0)(2), Button)
                     r = CInt(dv.Item(0)(4))
@@ -253,11 +263,11 @@ Public Class Form2
             Iterasyon = 0
             nSatir = CInt(TextBox1.Text)
             nSutun = CInt(TextBox2.Text)
-            dv1 = New DataView(dtTumKameralar, "", "ID", DataViewRowState.CurrentRows)
+            dv1 = New DataView(dtTumKameralar, "", "ID Desc", DataViewRowState.CurrentRows)
             If dv1.Count = 0 Then
                 p = 1
             Else
-                p = CInt(dv1.Item(0)(2))
+                p = CInt(dv1.Item(0)(2)) + 1
             End If
             Dim drd As DataRow = dtTumKameralar.NewRow
             drd(0) = nSatir
@@ -274,7 +284,7 @@ Public Class Form2
                     tmpstr2 = ""
                     EkranY = Iterasyon + nSatir
                     EkranX = VariableY + nSutun
-                    IDSearch = (EkranX * 9) + EkranY
+                    IDSearch = (EkranX * 10) + EkranY
                     dv = New DataView(dtFormControls, "ID=" & IDSearch, "", DataViewRowState.CurrentRows)
                     bTempO = DirectCast(dv.Item(0)(2), Button)
                     r = CInt(dv.Item(0)(4))
@@ -298,11 +308,11 @@ Public Class Form2
             Iterasyon = 0
             nSatir = CInt(TextBox1.Text)
             nSutun = CInt(TextBox2.Text)
-            dv1 = New DataView(dtTumKameralar, "", "ID", DataViewRowState.CurrentRows)
+            dv1 = New DataView(dtTumKameralar, "", "ID Desc", DataViewRowState.CurrentRows)
             If dv1.Count = 0 Then
                 p = 1
             Else
-                p = CInt(dv1.Item(0)(2))
+                p = CInt(dv1.Item(0)(2)) + 1
             End If
             Dim drd As DataRow = dtTumKameralar.NewRow
             drd(0) = nSatir
@@ -318,7 +328,7 @@ Public Class Form2
                     tmpstr2 = ""
                     EkranY = Iterasyon + nSatir
                     EkranX = VariableY + nSutun
-                    IDSearch = (EkranX * 9) + EkranY
+                    IDSearch = (EkranX * 10) + EkranY
                     dv = New DataView(dtFormControls, "ID=" & IDSearch, "", DataViewRowState.CurrentRows)
                     bTempO = DirectCast(dv.Item(0)(2), Button)
                     r = CInt(dv.Item(0)(4))
