@@ -45,6 +45,19 @@ Module Driver
     End Function
 
     ''' <summary>
+    ''' Presses Reset and checks the loaded state: every cell black with no camera, no camera rows,
+    ''' and the next camera gets ID 1.
+    ''' </summary>
+    Sub AssertResetRestoresTheLoadedState(form As Form)
+        Click(form, "ResetFunction")
+        Assert.Empty(Lit(form))
+        Assert.Empty(CameraIDs(form))
+        Assert.All(Rows(form, "DataGrid1"), Sub(r) Assert.Equal("", r("Kameralar")))
+        AddCamera(form, "Camera 360", 4, 4)
+        Assert.Equal({1}, CameraIDs(form))
+    End Sub
+
+    ''' <summary>
     ''' Clicks the button and answers the dialog that it opens: a MsgBox is closed, an InputBox gets
     ''' the reply and OK. Returns what the dialog said.
     ''' </summary>

@@ -48,12 +48,7 @@ Public Class Form1Tests
         Using form = Shown(Of Form1)()
             AddCamera(form, "Camera 360", 2, 3)
             AddCamera(form, "Camera 360", 7, 7)
-            Click(form, "ResetFunction")
-            Assert.Empty(Lit(form))
-            Assert.Empty(CameraIDs(form))
-            Assert.All(Rows(form, "DataGrid1"), Sub(r) Assert.Equal("", r("Kameralar")))
-            AddCamera(form, "Camera 360", 2, 3)
-            Assert.Equal({1}, CameraIDs(form))
+            AssertResetRestoresTheLoadedState(form)
         End Using
     End Sub
 

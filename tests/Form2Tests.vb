@@ -20,12 +20,7 @@ Public Class Form2Tests
         Using form = Shown(Of Form2)()
             AddCamera(form, "Camera 360", 4, 4)
             AddCamera(form, "Camera 90--", 2, 7)
-            Click(form, "ResetFunction")
-            Assert.Empty(Lit(form))
-            Assert.Empty(CameraIDs(form))
-            Assert.All(Rows(form, "DataGrid1"), Sub(r) Assert.Equal("", r("Kameralar")))
-            AddCamera(form, "Camera 360", 4, 4)
-            Assert.Equal({1}, CameraIDs(form))
+            AssertResetRestoresTheLoadedState(form)
         End Using
     End Sub
 
