@@ -141,6 +141,9 @@ Public Class Form1
         Dim cameraCoordinateX, cameraCoordinateY As Integer
 
         Dim radius360, radius90, radius90div2 As Integer
+        ' An empty or non-numeric range, Column or Row adds nothing.
+        If Not IsNumeric(txtMenzil90.Text) Or Not IsNumeric(txtMenzil360.Text) _
+        Or Not IsNumeric(TextBox1.Text) Or Not IsNumeric(TextBox2.Text) Then Exit Sub
         ' A range counts the camera's own cell, so Range90 = 5 reaches offsets 0 to 4.
         radius90 = CInt(txtMenzil90.Text) - 1
         radius360 = CInt(txtMenzil360.Text) - 1
@@ -152,9 +155,8 @@ Public Class Form1
         If ComboBox1.Text = "Camera 360" Then
             cameraCoordinateXString = TextBox1.Text 'x
             cameraCoordinateYString = TextBox2.Text 'y
-            ' Non-numeric text makes CInt throw. A coordinate outside 0 to 9 stops the loops
-            ' before any cell is reached, so the camera row is still added but with an empty cell
-            ' list.
+            ' A coordinate outside 0 to 9 stops the loops before any cell is reached, so the
+            ' camera row is still added but with an empty cell list.
             cameraCoordinateX = CInt(cameraCoordinateXString)
             cameraCoordinateY = CInt(cameraCoordinateYString)
             lineIDToFind = 0
@@ -629,6 +631,8 @@ Public Class Form1
         Dim cc As Integer = dtFormControls.Rows.Count - 1
         Dim j As Integer
         Dim tempButton As Button
+        ' An empty or non-numeric ID closes nothing.
+        If Not IsNumeric(TextBox4.Text) Then Exit Sub
         For i = 0 To cc
 
             tempString = dtFormControls.Rows(i)("Kameralar")
@@ -652,11 +656,11 @@ Public Class Form1
                 dtFormControls.Rows(i)("Kameralar") = tempString
             End If
         Next
-        ' TextBox4 must hold an existing camera ID. Clearing the cell list instead of deleting the
-        ' row marks the camera closed while keeping its ID taken; the result count reads this
-        ' field.
+        ' Clearing the cell list instead of deleting the row marks the camera closed while keeping
+        ' its ID taken; the result count reads this field. An ID with no camera row has none to
+        ' clear.
         tempDV = New DataView(dtTumKameralar, "ID=" & TextBox4.Text, "", DataViewRowState.CurrentRows)
-        tempDV.Item(0)("GorduguNoktalar") = ""
+        If tempDV.Count > 0 Then tempDV.Item(0)("GorduguNoktalar") = ""
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
@@ -665,6 +669,8 @@ Public Class Form1
         Dim tempString As String
 
         Randomize()
+        ' An empty or non-numeric Eps closes nothing.
+        If Not IsNumeric(txtEps.Text) Then Exit Sub
         EPS = CInt(txtEps.Text)
 
         For i = 1 To EPS
@@ -675,6 +681,7 @@ Public Class Form1
                 BtnRemove_Click(sender, e)
             End If
         Next
+        cameraCount = dtTumKameralar.Rows.Count - 1
         For i = 0 To cameraCount
             If Trim(dtTumKameralar.Rows(i)("GorduguNoktalar")) <> "" Then
                 tempString = tempString & dtTumKameralar.Rows(i)("ID") & "-"
@@ -726,10 +733,14 @@ Public Class Form1
 
 
         Randomize()
+        ' An empty or non-numeric Eps runs no experiment.
+        If Not IsNumeric(txtEps.Text) Then Exit Sub
         EPS = CInt(txtEps.Text)
-        ExperimentCount = CInt(InputBox("experiment count ?"))
-        ' The loop runs from 0, so n experiments give a bound of n - 1. Cancel or blank input
-        ' returns an empty string, which CInt cannot convert.
+        tempString = InputBox("experiment count ?")
+        ' Cancel or blank input returns an empty string, and no experiment runs.
+        If Not IsNumeric(tempString) Then Exit Sub
+        ExperimentCount = CInt(tempString)
+        ' The loop runs from 0, so n experiments give a bound of n - 1.
         ExperimentCount = ExperimentCount - 1
 
         ' stepCounter rises once per step across all experiments and ends exactly at this maximum.

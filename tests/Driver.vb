@@ -19,10 +19,10 @@ Module Driver
         CType(Find(form, name), Button).PerformClick()
     End Sub
 
-    Sub AddCamera(form As Form, type As String, x As Integer, y As Integer)
+    Sub AddCamera(form As Form, type As String, x As String, y As String)
         Find(form, "ComboBox1").Text = type
-        Find(form, "TextBox1").Text = CStr(x)
-        Find(form, "TextBox2").Text = CStr(y)
+        Find(form, "TextBox1").Text = x
+        Find(form, "TextBox2").Text = y
         Click(form, "AddFunction")
     End Sub
 
@@ -81,8 +81,11 @@ Module Driver
                 End If
             End Sub
         timer.Start()
-        Click(form, name)
-        timer.Dispose()
+        Try
+            Click(form, name)
+        Finally
+            timer.Dispose()
+        End Try
         Return said
     End Function
 End Module

@@ -17,6 +17,12 @@ Public Class Form1Tests
     <Fact>
     Public Sub AddLightsADiamondAroundTheCameraAndNumbersTheCameras()
         Using form = Shown(Of Form1)()
+            AddCamera(form, "Camera 360", "", "3")
+            AddCamera(form, "Camera 360", "2", "x")
+            Find(form, "txtMenzil360").Text = ""
+            AddCamera(form, "Camera 360", 2, 3)
+            Assert.Empty(Lit(form))
+            Find(form, "txtMenzil360").Text = "6"
             AddCamera(form, "Camera 360", 2, 3)
             Assert.Equal(Diamond32, Lit(form))
             Assert.Equal({1}, CameraIDs(form))
@@ -81,6 +87,12 @@ Public Class Form1Tests
         Using form = Shown(Of Form1)()
             AddCamera(form, "Camera 360", 2, 3)
             AddCamera(form, "Camera 360", 3, 3)
+            ' An empty box or an ID with no camera closes nothing.
+            For Each id In {"", "9"}
+                Find(form, "TextBox4").Text = id
+                Click(form, "BtnRemove")
+            Next
+            Assert.Equal(18, Lit(form).Length)
             Find(form, "TextBox4").Text = "1"
             Click(form, "BtnRemove")
             Assert.Equal({"b13", "b22", "b23", "b24", "b31", "b32", "b33", "b34", "b35", "b42", "b43", "b44", "b53"}, Lit(form))
@@ -104,7 +116,12 @@ Public Class Form1Tests
     <Fact>
     Public Sub AutoAddRemoveClosesCamerasWhileCoverageHoldsAndListsEachResult()
         Using form = Shown(Of Form1)()
+            ' A blank Eps, or a blank answer as Cancel gives, runs no experiment.
+            Find(form, "txtEps").Text = ""
+            Click(form, "Button3")
             Find(form, "txtEps").Text = "30"
+            ClickAndAnswer(form, "Button3", "")
+            Assert.Empty(Rows(form, "DataGrid3"))
             Assert.Equal("experiment count ?", ClickAndAnswer(form, "Button3", "2"))
             Dim results = Rows(form, "DataGrid3").ToArray()
             Assert.Equal({1, 2}, results.Select(Function(r) CInt(r("ResultID"))))
@@ -115,6 +132,23 @@ Public Class Form1Tests
             Assert.Equal(100, Lit(form).Length)
             Dim progress = CType(Find(form, "ProgressBar1"), ProgressBar)
             Assert.Equal({60, 60}, {progress.Maximum, progress.Value})
+        End Using
+    End Sub
+
+    ' Auto Close is hidden on the form; it is shown here as a user would need it.
+    <Fact>
+    Public Sub AutoCloseTriesRandomIDsAndListsEveryCameraStillOpen()
+        Using form = Shown(Of Form1)()
+            AddCamera(form, "Camera 360", 2, 3)
+            AddCamera(form, "Camera 360", 3, 3)
+            Find(form, "Button5").Visible = True
+            Find(form, "txtEps").Text = ""
+            Click(form, "Button5")
+            Find(form, "txtEps").Text = "20"
+            ' Each camera sees a cell the other does not, so neither closes, and IDs 3 to 500 have
+            ' no camera.
+            Assert.Equal("1-2-", ClickAndAnswer(form, "Button5"))
+            Assert.Equal(18, Lit(form).Length)
         End Using
     End Sub
 End Class
