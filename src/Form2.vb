@@ -93,14 +93,13 @@ Public Class Form2
         ' Reach in steps from the camera cell. Unclipped, one quarter covers 5+4+3+2+1 = 15 cells.
         Dim colSayi As Integer = 4
         Dim rowSayi As Integer = 4
+        ' An empty or non-numeric X or Y adds nothing.
+        If Not IsNumeric(TextBox1.Text) Or Not IsNumeric(TextBox2.Text) Then Exit Sub
         ''''''TUM KAMERA ICIN SATIRLAR
 
         If ComboBox1.Text = "Camera 360" Then
             Dim nSatir, nSutun, Iterasyon As Integer
             Iterasyon = 0
-            ' CInt throws on empty or non-numeric text, and then no camera row is added. A start
-            ' outside 0..9 fails the loop bounds at once, so the row is added with an empty cell
-            ' list.
             nSatir = CInt(TextBox1.Text)
             nSutun = CInt(TextBox2.Text)
             ' The view is sorted by ID descending. p is 1 with no cameras, otherwise the highest
@@ -117,11 +116,11 @@ Public Class Form2
             drd(2) = p
             drd(3) = ComboBox1.Text
             tmpstr = ""
-            ' Walks rows upward from nSatir and columns upward from nSutun, with row offset +
-            ' column offset <= 4. The bounds keep both coordinates in 0..9, so the ID lookup
-            ' always finds a row.
+            ' Walks rows upward from nSatir and, on each row, columns from the leftmost in reach
+            ' (never below 0) rightward, with |row offset| + |column offset| <= 4. The bounds keep
+            ' both coordinates in 0..9, so the ID lookup always finds a row.
             Do While Iterasyon + nSatir <= 9 And Iterasyon <= rowSayi And Iterasyon + nSatir >= 0
-                Dim VariableY As Integer = 0
+                Dim VariableY As Integer = System.Math.Max(Iterasyon - rowSayi, -nSutun)
                 Do While VariableY <= rowSayi - Iterasyon And VariableY + nSutun <= 9 And VariableY + nSutun >= 0
                     Dim bTempO As New Button
                     tmpstr2 = ""
@@ -143,13 +142,13 @@ Public Class Form2
                 Iterasyon += 1
             Loop
 
-            ' Mirror pass walking rows downward. Row nSatir is walked by both passes, so its cells
-            ' get p twice and their IDs appear twice in tmpstr.
-            Iterasyon = 0
+            ' Mirror pass walking rows downward from the row below nSatir, which the first pass
+            ' has already walked.
+            Iterasyon = -1
             ' Iterasyon <= rowSayi always holds once Iterasyon goes negative. The loop stops only
             ' when the row drops below 0, and the inner loop stops running once |Iterasyon| > 4.
             Do While Iterasyon + nSatir <= 9 And Iterasyon <= rowSayi And Iterasyon + nSatir >= 0
-                Dim VariableY As Integer = 0
+                Dim VariableY As Integer = System.Math.Max(System.Math.Abs(Iterasyon) - rowSayi, -nSutun)
                 Do While System.Math.Abs(VariableY) <= rowSayi - System.Math.Abs(Iterasyon) And VariableY + nSutun <= 9 And VariableY + nSutun >= 0
                     Dim bTempO As New Button
                     tmpstr2 = ""

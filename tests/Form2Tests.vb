@@ -2,6 +2,9 @@ Public Class Form2Tests
     <Fact>
     Public Sub AddLightsTheCellsBesideTheCameraAndNumbersTheCameras()
         Using form = Shown(Of Form2)()
+            AddCamera(form, "Camera 360", "", "0")
+            AddCamera(form, "Camera 360", "0", "x")
+            Assert.Empty(Lit(form))
             AddCamera(form, "Camera 360", 0, 0)
             Dim cells = Lit(form)
             Assert.Equal(15, cells.Length)
@@ -12,6 +15,12 @@ Public Class Form2Tests
             AddCamera(form, "Camera 360", 0, 0)
             Assert.Equal({1, 2}, CameraIDs(form))
             Assert.Equal(" 1 2", Rows(form, "DataGrid1").First(Function(r) CType(r("Obj"), Button).Name = "b13")("Kameralar"))
+        End Using
+        ' Away from the edges a 360 camera sees every cell within 4 steps, on both sides.
+        Using form = Shown(Of Form2)()
+            AddCamera(form, "Camera 360", 4, 4)
+            Assert.Equal(41, Lit(form).Length)
+            Assert.Subset(Lit(form).ToHashSet(), New HashSet(Of String) From {"b40", "b48", "b04", "b84"})
         End Using
     End Sub
 
