@@ -16,7 +16,7 @@ Public Class Form2
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         dtFormControls.Columns.Add("X", Type.GetType("System.Int16"))
         dtFormControls.Columns.Add("Y", Type.GetType("System.Int16"))
         dtFormControls.Columns.Add("Obj", Type.GetType("System.Object"))
@@ -25,19 +25,19 @@ Public Class Form2
         dtFormControls.Columns.Add("Kameralar", Type.GetType("System.String"))
         Dim i As Integer
         Dim lastIndex As Integer = Me.Controls.Count - 1
-        Dim Keyi As Integer = 0
+        Dim rowCounter As Integer = 0
         For i = 0 To lastIndex
-            Dim Key As String = Me.Controls.Item(i).Name
+            Dim controlname As String = Me.Controls.Item(i).Name
             ' Only the grid buttons have names starting with "b". Any control named that way must
             ' be a Button or the DirectCast throws.
-            If Mid(Key, 1, 1) = "b" Then
+            If Mid(controlname, 1, 1) = "b" Then
                 Dim bTemp As New Button
                 bTemp = DirectCast(Me.Controls.Item(i), Button)
                 Dim drTemp As DataRow = dtFormControls.NewRow
                 ' The first digit of the name is the button's screen row and the second is its
                 ' screen column, so "X" holds the row and "Y" the column.
-                drTemp(0) = Mid(Key, 2, 1)
-                drTemp(1) = Mid(Key, 3, 1)
+                drTemp(0) = Mid(controlname, 2, 1)
+                drTemp(1) = Mid(controlname, 3, 1)
                 drTemp(2) = bTemp
                 ' Every cell starts black. Highlighted cells turn yellow until Reset turns them
                 ' back.
@@ -49,8 +49,8 @@ Public Class Form2
                 drTemp(3) = (CInt(drTemp(1)) * 10) + CInt(drTemp(0))
                 ' Rows are only appended, so DatatableID equals the row's index. AddFunction
                 ' relies on this when it writes through Rows(r).
-                drTemp(4) = Keyi
-                Keyi += 1
+                drTemp(4) = rowCounter
+                rowCounter += 1
                 drTemp(5) = ""
                 dtFormControls.Rows.Add(drTemp)
             End If
