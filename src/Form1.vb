@@ -133,14 +133,14 @@ Public Class Form1
         Dim drTumKameralar As DataRow
 
         Dim tempButton As Button
-        Dim lineIDToFind As Integer
+        Dim offsetX As Integer
         Dim rowIndex As Integer
-        Dim cameraID, border As Integer
+        Dim cameraID, offsetY As Integer
         Dim cellX, cellY, cellID As Integer
         Dim cameraCoordinateXString, cameraCoordinateYString, tempObject As String
         Dim cameraCoordinateX, cameraCoordinateY As Integer
 
-        Dim radius360, radius90, radius90div2 As Integer
+        Dim radius360, radius90, radius360div2 As Integer
         ' An empty or non-numeric range, Column or Row adds nothing.
         If Not IsNumeric(txtMenzil90.Text) Or Not IsNumeric(txtMenzil360.Text) _
         Or Not IsNumeric(TextBox1.Text) Or Not IsNumeric(TextBox2.Text) Then Exit Sub
@@ -149,7 +149,7 @@ Public Class Form1
         radius360 = CInt(txtMenzil360.Text) - 1
         ' Assigning a Double to an Integer rounds half to even. With the default Range360 of 6, 5
         ' / 2 = 2.5 gives 2, and the four quadrants then cover a 13-cell diamond.
-        radius90div2 = radius360 / 2
+        radius360div2 = radius360 / 2
 
         'Camera Type 360
         If ComboBox1.Text = "Camera 360" Then
@@ -159,7 +159,7 @@ Public Class Form1
             ' camera row is still added but with an empty cell list.
             cameraCoordinateX = CInt(cameraCoordinateXString)
             cameraCoordinateY = CInt(cameraCoordinateYString)
-            lineIDToFind = 0
+            offsetX = 0
 
             ' The next ID is the highest existing ID plus one, or 1 when empty. Closed cameras
             ' keep their rows, so IDs are never reused.
@@ -178,25 +178,25 @@ Public Class Form1
             drTumKameralar.Item(3) = ComboBox1.Text
             tempString = ""
 
-            Do While lineIDToFind + cameraCoordinateX <= 9 _
-            And lineIDToFind <= radius90div2 _
-            And lineIDToFind + cameraCoordinateX >= 0
-                border = 0
-                Do While border <= radius90div2 _
-                And border + cameraCoordinateY <= 9 _
-                And border + cameraCoordinateY >= 0
+            Do While offsetX + cameraCoordinateX <= 9 _
+            And offsetX <= radius360div2 _
+            And offsetX + cameraCoordinateX >= 0
+                offsetY = 0
+                Do While offsetY <= radius360div2 _
+                And offsetY + cameraCoordinateY <= 9 _
+                And offsetY + cameraCoordinateY >= 0
                     ' Trims the far corner of each quadrant by skipping offsets (r-1, r), (r, r)
                     ' and (r, r-1); And binds tighter than Or. For example, with Range90 = 5, r =
                     ' 4, so a full quadrant covers 25 - 3 = 22 cells. A radius of 1 keeps only the
                     ' camera's own cell, and a radius of 0 keeps none.
-                    If Not (lineIDToFind >= radius90div2 - 1 _
-                    And border = radius90div2 _
-                    Or lineIDToFind = radius90div2 _
-                    And border = radius90div2 - 1) Then
+                    If Not (offsetX >= radius360div2 - 1 _
+                    And offsetY = radius360div2 _
+                    Or offsetX = radius360div2 _
+                    And offsetY = radius360div2 - 1) Then
                         tempButton = New Button
                         tempObject = ""
-                        cellX = lineIDToFind + cameraCoordinateX
-                        cellY = border + cameraCoordinateY
+                        cellX = offsetX + cameraCoordinateX
+                        cellY = offsetY + cameraCoordinateY
                         cellID = cellY * 10 + cellX
 
                         ' The loop bounds keep cellX and cellY within 0 to 9, so cellID is 0 to 99
@@ -211,30 +211,30 @@ Public Class Form1
                         dtFormControls.Rows(rowIndex).Item(5) += " " & cameraID
                         tempString += " " & cellID
                     End If
-                    border = border + 1
+                    offsetY = offsetY + 1
 
 
                 Loop
-                lineIDToFind = lineIDToFind + 1
+                offsetX = offsetX + 1
 
             Loop
-            lineIDToFind = 0
-            border = 0
-            Do While lineIDToFind + cameraCoordinateX <= 9 _
-            And Math.Abs(lineIDToFind) <= radius90div2 _
-                And lineIDToFind + cameraCoordinateX >= 0
-                border = 0
-                Do While Math.Abs(border) <= radius90div2 _
-                And border + cameraCoordinateY <= 9 _
-                And border + cameraCoordinateY >= 0
-                    If Not (Math.Abs(lineIDToFind) >= radius90div2 - 1 _
-                    And Math.Abs(border) = radius90div2 _
-                    Or Math.Abs(lineIDToFind) = radius90div2 _
-                    And Math.Abs(border) = radius90div2 - 1) Then
+            offsetX = 0
+            offsetY = 0
+            Do While offsetX + cameraCoordinateX <= 9 _
+            And Math.Abs(offsetX) <= radius360div2 _
+                And offsetX + cameraCoordinateX >= 0
+                offsetY = 0
+                Do While Math.Abs(offsetY) <= radius360div2 _
+                And offsetY + cameraCoordinateY <= 9 _
+                And offsetY + cameraCoordinateY >= 0
+                    If Not (Math.Abs(offsetX) >= radius360div2 - 1 _
+                    And Math.Abs(offsetY) = radius360div2 _
+                    Or Math.Abs(offsetX) = radius360div2 _
+                    And Math.Abs(offsetY) = radius360div2 - 1) Then
                         tempButton = New Button
                         tempObject = ""
-                        cellX = lineIDToFind + cameraCoordinateX
-                        cellY = border + cameraCoordinateY
+                        cellX = offsetX + cameraCoordinateX
+                        cellY = offsetY + cameraCoordinateY
                         cellID = cellY * 10 + cellX
                         tempDV = New DataView(dtFormControls, "ID=" & cellID, "", DataViewRowState.CurrentRows)
                         tempButton = tempDV.Item(0).Item(2)
@@ -249,31 +249,31 @@ Public Class Form1
                         End If
                         tempString += " " & cellID
                     End If
-                    border = border + 1
+                    offsetY = offsetY + 1
 
 
                 Loop
-                lineIDToFind = lineIDToFind - 1
+                offsetX = offsetX - 1
 
             Loop
 
-            lineIDToFind = 0
-            border = 0
-            Do While lineIDToFind + cameraCoordinateX <= 9 _
-            And lineIDToFind <= radius90div2 _
-            And lineIDToFind + cameraCoordinateX >= 0
-                border = 0
-                Do While Math.Abs(border) <= radius90div2 _
-                And border + cameraCoordinateY <= 9 _
-                And border + cameraCoordinateY >= 0
-                    If Not (Math.Abs(lineIDToFind) >= radius90div2 - 1 _
-                    And Math.Abs(border) = radius90div2 _
-                    Or Math.Abs(lineIDToFind) = radius90div2 _
-                    And Math.Abs(border) = radius90div2 - 1) Then
+            offsetX = 0
+            offsetY = 0
+            Do While offsetX + cameraCoordinateX <= 9 _
+            And offsetX <= radius360div2 _
+            And offsetX + cameraCoordinateX >= 0
+                offsetY = 0
+                Do While Math.Abs(offsetY) <= radius360div2 _
+                And offsetY + cameraCoordinateY <= 9 _
+                And offsetY + cameraCoordinateY >= 0
+                    If Not (Math.Abs(offsetX) >= radius360div2 - 1 _
+                    And Math.Abs(offsetY) = radius360div2 _
+                    Or Math.Abs(offsetX) = radius360div2 _
+                    And Math.Abs(offsetY) = radius360div2 - 1) Then
                         tempButton = New Button
                         tempObject = ""
-                        cellX = lineIDToFind + cameraCoordinateX
-                        cellY = border + cameraCoordinateY
+                        cellX = offsetX + cameraCoordinateX
+                        cellY = offsetY + cameraCoordinateY
                         cellID = cellY * 10 + cellX
                         tempDV = New DataView(dtFormControls, "ID=" & cellID, "", DataViewRowState.CurrentRows)
                         tempButton = tempDV.Item(0).Item(2)
@@ -286,31 +286,31 @@ Public Class Form1
 
                         tempString += " " & cellID
                     End If
-                    border = border - 1
+                    offsetY = offsetY - 1
 
 
                 Loop
-                lineIDToFind = lineIDToFind + 1
+                offsetX = offsetX + 1
 
             Loop
 
-            lineIDToFind = 0
-            border = 0
-            Do While lineIDToFind + cameraCoordinateX <= 9 _
-            And Math.Abs(lineIDToFind) <= radius90div2 _
-                And lineIDToFind + cameraCoordinateX >= 0
-                border = 0
-                Do While Math.Abs(border) <= radius90div2 _
-                And border + cameraCoordinateY <= 9 _
-                And border + cameraCoordinateY >= 0
-                    If Not (Math.Abs(lineIDToFind) >= radius90div2 - 1 _
-                    And Math.Abs(border) = radius90div2 _
-                    Or Math.Abs(lineIDToFind) = radius90div2 _
-                    And Math.Abs(border) = radius90div2 - 1) Then
+            offsetX = 0
+            offsetY = 0
+            Do While offsetX + cameraCoordinateX <= 9 _
+            And Math.Abs(offsetX) <= radius360div2 _
+                And offsetX + cameraCoordinateX >= 0
+                offsetY = 0
+                Do While Math.Abs(offsetY) <= radius360div2 _
+                And offsetY + cameraCoordinateY <= 9 _
+                And offsetY + cameraCoordinateY >= 0
+                    If Not (Math.Abs(offsetX) >= radius360div2 - 1 _
+                    And Math.Abs(offsetY) = radius360div2 _
+                    Or Math.Abs(offsetX) = radius360div2 _
+                    And Math.Abs(offsetY) = radius360div2 - 1) Then
                         tempButton = New Button
                         tempObject = ""
-                        cellX = lineIDToFind + cameraCoordinateX
-                        cellY = border + cameraCoordinateY
+                        cellX = offsetX + cameraCoordinateX
+                        cellY = offsetY + cameraCoordinateY
                         cellID = cellY * 10 + cellX
                         tempDV = New DataView(dtFormControls, "ID=" & cellID, "", DataViewRowState.CurrentRows)
                         tempButton = tempDV.Item(0).Item(2)
@@ -323,11 +323,11 @@ Public Class Form1
 
                         tempString += " " & cellID
                     End If
-                    border = border - 1
+                    offsetY = offsetY - 1
 
 
                 Loop
-                lineIDToFind = lineIDToFind - 1
+                offsetX = offsetX - 1
 
             Loop
             ' Axis cells may appear here more than once. Later code reads only whether this field
@@ -344,7 +344,7 @@ Public Class Form1
             cameraCoordinateYString = TextBox2.Text 'y
             cameraCoordinateX = CInt(cameraCoordinateXString)
             cameraCoordinateY = CInt(cameraCoordinateYString)
-            lineIDToFind = 0
+            offsetX = 0
 
             tempDv2 = New DataView(dtTumKameralar, "", "ID Desc", DataViewRowState.CurrentRows)
             If tempDv2.Count = 0 Then
@@ -363,22 +363,22 @@ Public Class Form1
 
             ' The sign pair follows the axis labels on the form: the first sign is X (+ toward
             ' column 9), the second is Y (+ toward row 0). Rows grow toward the "-" label, so this
-            ' "+-" camera walks border upward.
-            Do While lineIDToFind + cameraCoordinateX <= 9 _
-            And lineIDToFind <= radius90 _
-            And lineIDToFind + cameraCoordinateX >= 0
-                border = 0
-                Do While border <= radius90 _
-                And border + cameraCoordinateY <= 9 _
-                And border + cameraCoordinateY >= 0
-                    If Not (lineIDToFind >= radius90 - 1 _
-                    And border = radius90 _
-                    Or lineIDToFind = radius90 _
-                    And border = radius90 - 1) Then
+            ' "+-" camera walks offsetY upward.
+            Do While offsetX + cameraCoordinateX <= 9 _
+            And offsetX <= radius90 _
+            And offsetX + cameraCoordinateX >= 0
+                offsetY = 0
+                Do While offsetY <= radius90 _
+                And offsetY + cameraCoordinateY <= 9 _
+                And offsetY + cameraCoordinateY >= 0
+                    If Not (offsetX >= radius90 - 1 _
+                    And offsetY = radius90 _
+                    Or offsetX = radius90 _
+                    And offsetY = radius90 - 1) Then
                         tempButton = New Button
                         tempObject = ""
-                        cellX = lineIDToFind + cameraCoordinateX
-                        cellY = border + cameraCoordinateY
+                        cellX = offsetX + cameraCoordinateX
+                        cellY = offsetY + cameraCoordinateY
                         cellID = cellY * 10 + cellX
                         tempDV = New DataView(dtFormControls, "ID=" & cellID, "", DataViewRowState.CurrentRows)
 
@@ -389,11 +389,11 @@ Public Class Form1
                         tempString += " " & cellID
 
                     End If
-                    border = border + 1
+                    offsetY = offsetY + 1
 
 
                 Loop
-                lineIDToFind = lineIDToFind + 1
+                offsetX = offsetX + 1
 
             Loop
             drTumKameralar.Item(4) = tempString
@@ -406,7 +406,7 @@ Public Class Form1
             cameraCoordinateYString = TextBox2.Text 'y
             cameraCoordinateX = CInt(cameraCoordinateXString)
             cameraCoordinateY = CInt(cameraCoordinateYString)
-            lineIDToFind = 0
+            offsetX = 0
 
             tempDv2 = New DataView(dtTumKameralar, "", "ID Desc", DataViewRowState.CurrentRows)
             If tempDv2.Count = 0 Then
@@ -424,21 +424,21 @@ Public Class Form1
             tempString = ""
 
             ' "90--": X goes down and rows go up, toward the "-" label.
-            Do While lineIDToFind + cameraCoordinateX <= 9 _
-            And Math.Abs(lineIDToFind) <= radius90 _
-              And lineIDToFind + cameraCoordinateX >= 0
-                border = 0
-                Do While Math.Abs(border) <= radius90 _
-                And border + cameraCoordinateY <= 9 _
-                And border + cameraCoordinateY >= 0
-                    If Not (Math.Abs(lineIDToFind) >= radius90 - 1 _
-                    And Math.Abs(border) = radius90 _
-                    Or Math.Abs(lineIDToFind) = radius90 _
-                    And Math.Abs(border) = radius90 - 1) Then
+            Do While offsetX + cameraCoordinateX <= 9 _
+            And Math.Abs(offsetX) <= radius90 _
+              And offsetX + cameraCoordinateX >= 0
+                offsetY = 0
+                Do While Math.Abs(offsetY) <= radius90 _
+                And offsetY + cameraCoordinateY <= 9 _
+                And offsetY + cameraCoordinateY >= 0
+                    If Not (Math.Abs(offsetX) >= radius90 - 1 _
+                    And Math.Abs(offsetY) = radius90 _
+                    Or Math.Abs(offsetX) = radius90 _
+                    And Math.Abs(offsetY) = radius90 - 1) Then
                         tempButton = New Button
                         tempObject = ""
-                        cellX = lineIDToFind + cameraCoordinateX
-                        cellY = border + cameraCoordinateY
+                        cellX = offsetX + cameraCoordinateX
+                        cellY = offsetY + cameraCoordinateY
                         cellID = cellY * 10 + cellX
                         tempDV = New DataView(dtFormControls, "ID=" & cellID, "", DataViewRowState.CurrentRows)
                         tempButton = tempDV.Item(0).Item(2)
@@ -447,11 +447,11 @@ Public Class Form1
                         dtFormControls.Rows(rowIndex).Item(5) += " " & cameraID
                         tempString += " " & cellID
                     End If
-                    border = border + 1
+                    offsetY = offsetY + 1
 
 
                 Loop
-                lineIDToFind = lineIDToFind - 1
+                offsetX = offsetX - 1
 
             Loop
             drTumKameralar.Item(4) = tempString
@@ -465,7 +465,7 @@ Public Class Form1
             cameraCoordinateYString = TextBox2.Text 'y
             cameraCoordinateX = CInt(cameraCoordinateXString)
             cameraCoordinateY = CInt(cameraCoordinateYString)
-            lineIDToFind = 0
+            offsetX = 0
 
             tempDv2 = New DataView(dtTumKameralar, "", "ID Desc", DataViewRowState.CurrentRows)
             If tempDv2.Count = 0 Then
@@ -483,21 +483,21 @@ Public Class Form1
             tempString = ""
 
             ' "90++": X goes up and rows go down, toward the "+" label at row 0.
-            Do While lineIDToFind + cameraCoordinateX <= 9 _
-            And lineIDToFind <= radius90 _
-            And lineIDToFind + cameraCoordinateX >= 0
-                border = 0
-                Do While Math.Abs(border) <= radius90 _
-                And border + cameraCoordinateY <= 9 _
-                And border + cameraCoordinateY >= 0
-                    If Not (Math.Abs(lineIDToFind) >= radius90 - 1 _
-                    And Math.Abs(border) = radius90 _
-                    Or Math.Abs(lineIDToFind) = radius90 _
-                    And Math.Abs(border) = radius90 - 1) Then
+            Do While offsetX + cameraCoordinateX <= 9 _
+            And offsetX <= radius90 _
+            And offsetX + cameraCoordinateX >= 0
+                offsetY = 0
+                Do While Math.Abs(offsetY) <= radius90 _
+                And offsetY + cameraCoordinateY <= 9 _
+                And offsetY + cameraCoordinateY >= 0
+                    If Not (Math.Abs(offsetX) >= radius90 - 1 _
+                    And Math.Abs(offsetY) = radius90 _
+                    Or Math.Abs(offsetX) = radius90 _
+                    And Math.Abs(offsetY) = radius90 - 1) Then
                         tempButton = New Button
                         tempObject = ""
-                        cellX = lineIDToFind + cameraCoordinateX
-                        cellY = border + cameraCoordinateY
+                        cellX = offsetX + cameraCoordinateX
+                        cellY = offsetY + cameraCoordinateY
                         cellID = cellY * 10 + cellX
                         tempDV = New DataView(dtFormControls, "ID=" & cellID, "", DataViewRowState.CurrentRows)
                         tempButton = tempDV.Item(0).Item(2)
@@ -506,11 +506,11 @@ Public Class Form1
                         dtFormControls.Rows(rowIndex).Item(5) += " " & cameraID
                         tempString += " " & cellID
                     End If
-                    border = border - 1
+                    offsetY = offsetY - 1
 
 
                 Loop
-                lineIDToFind = lineIDToFind + 1
+                offsetX = offsetX + 1
 
             Loop
             drTumKameralar.Item(4) = tempString
@@ -525,7 +525,7 @@ Public Class Form1
             cameraCoordinateYString = TextBox2.Text 'y
             cameraCoordinateX = CInt(cameraCoordinateXString)
             cameraCoordinateY = CInt(cameraCoordinateYString)
-            lineIDToFind = 0
+            offsetX = 0
 
             tempDv2 = New DataView(dtTumKameralar, "", "ID Desc", DataViewRowState.CurrentRows)
             If tempDv2.Count = 0 Then
@@ -543,21 +543,21 @@ Public Class Form1
             tempString = ""
 
             ' "90-+": both offsets go down.
-            Do While lineIDToFind + cameraCoordinateX <= 9 _
-            And Math.Abs(lineIDToFind) <= radius90 _
-            And lineIDToFind + cameraCoordinateX >= 0
-                border = 0
-                Do While Math.Abs(border) <= radius90 _
-                And border + cameraCoordinateY <= 9 _
-                And border + cameraCoordinateY >= 0
-                    If Not (Math.Abs(lineIDToFind) >= radius90 - 1 _
-                    And Math.Abs(border) = radius90 _
-                    Or Math.Abs(lineIDToFind) = radius90 _
-                    And Math.Abs(border) = radius90 - 1) Then
+            Do While offsetX + cameraCoordinateX <= 9 _
+            And Math.Abs(offsetX) <= radius90 _
+            And offsetX + cameraCoordinateX >= 0
+                offsetY = 0
+                Do While Math.Abs(offsetY) <= radius90 _
+                And offsetY + cameraCoordinateY <= 9 _
+                And offsetY + cameraCoordinateY >= 0
+                    If Not (Math.Abs(offsetX) >= radius90 - 1 _
+                    And Math.Abs(offsetY) = radius90 _
+                    Or Math.Abs(offsetX) = radius90 _
+                    And Math.Abs(offsetY) = radius90 - 1) Then
                         tempButton = New Button
                         tempObject = ""
-                        cellX = lineIDToFind + cameraCoordinateX
-                        cellY = border + cameraCoordinateY
+                        cellX = offsetX + cameraCoordinateX
+                        cellY = offsetY + cameraCoordinateY
                         cellID = cellY * 10 + cellX
                         tempDV = New DataView(dtFormControls, "ID=" & cellID, "", DataViewRowState.CurrentRows)
 
@@ -567,11 +567,11 @@ Public Class Form1
                         dtFormControls.Rows(rowIndex).Item(5) += " " & cameraID
                         tempString += " " & cellID
                     End If
-                    border = border - 1
+                    offsetY = offsetY - 1
 
 
                 Loop
-                lineIDToFind = lineIDToFind - 1
+                offsetX = offsetX - 1
 
             Loop
             drTumKameralar.Item(4) = tempString
