@@ -626,7 +626,7 @@ Public Class Form1
 
     Private Sub BtnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnRemove.Click
         Dim tempDV As DataView
-        Dim tempString, PreviousString As String
+        Dim tempString, paddedID As String
         Dim i As Integer
         Dim cc As Integer = dtFormControls.Rows.Count - 1
         Dim j As Integer
@@ -637,12 +637,12 @@ Public Class Form1
 
             tempString = dtFormControls.Rows(i)("Kameralar")
             tempString = " " & tempString & " "
-            PreviousString = " " & TextBox4.Text & " "
+            paddedID = " " & TextBox4.Text & " "
 
             ' Padding on both sides matches whole IDs only.
-            If tempString.IndexOf(PreviousString) <> -1 Then
+            If tempString.IndexOf(paddedID) <> -1 Then
                 ' For example, " 3 17 5 " without " 17 " becomes " 3 5 ", then "3 5".
-                tempString = Replace(tempString, PreviousString, " ")
+                tempString = Replace(tempString, paddedID, " ")
                 tempString = LTrim(tempString)
                 tempString = RTrim(tempString)
                 ' No camera is left on this cell, so it goes back to black.
@@ -665,7 +665,7 @@ Public Class Form1
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dim EPS As Integer
-        Dim cameraCount, i, j, k, Range As Integer
+        Dim cameraCount, i, j, k, randomID As Integer
         Dim tempString As String
 
         Randomize()
@@ -675,8 +675,8 @@ Public Class Form1
 
         For i = 1 To EPS
             ' The range 1 to 500 matches the 500 IDs Button2_Click creates after a reset.
-            Range = CInt(Int(Rnd() * 500) + 1)
-            TextBox4.Text = CStr(Range)
+            randomID = CInt(Int(Rnd() * 500) + 1)
+            TextBox4.Text = CStr(randomID)
             If CloseCamera() Then
                 BtnRemove_Click(sender, e)
             End If
@@ -697,16 +697,16 @@ Public Class Form1
     Function CloseCamera() As Boolean
         Dim i As Integer
         Dim cc As Integer = dtFormControls.Rows.Count - 1
-        Dim tempString, PreviousString As String
+        Dim tempString, paddedID As String
         Dim bolOK As Boolean = True
 
         For i = 0 To cc
             tempString = dtFormControls.Rows(i)("Kameralar")
             tempString = " " & tempString & " "
-            PreviousString = " " & TextBox4.Text & " "
+            paddedID = " " & TextBox4.Text & " "
 
-            If tempString.IndexOf(PreviousString) <> -1 Then
-                tempString = Replace(tempString, PreviousString, " ")
+            If tempString.IndexOf(paddedID) <> -1 Then
+                tempString = Replace(tempString, paddedID, " ")
                 tempString = LTrim(tempString)
                 tempString = RTrim(tempString)
 
@@ -724,7 +724,7 @@ Public Class Form1
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim EPS As Integer
-        Dim cameraCount, i, j, k, Range, ExperimentCount As Integer
+        Dim cameraCount, i, j, k, randomID, ExperimentCount As Integer
         Dim tempString As String
         Dim drResults As DataRow
         Dim ResultID As Integer
@@ -757,8 +757,8 @@ Public Class Form1
             For j = 1 To EPS
                 stepCounter = stepCounter + 1
                 ProgressBar1.Value = stepCounter
-                Range = CInt(Int(Rnd() * 500) + 1)
-                TextBox4.Text = CStr(Range)
+                randomID = CInt(Int(Rnd() * 500) + 1)
+                TextBox4.Text = CStr(randomID)
                 ' A random ID is closed only if coverage stays complete. IDs drawn again after
                 ' closing pass the test and change nothing.
                 If CloseCamera() Then
