@@ -48,7 +48,7 @@ Public Class Form2
                 ' EkranX*10+EkranY, so both formulas must change together.
                 drTemp(3) = (CInt(drTemp(1)) * 10) + CInt(drTemp(0))
                 ' Rows are only appended, so DatatableID equals the row's index. AddFunction
-                ' relies on this when it writes through Rows(r).
+                ' relies on this when it writes through Rows(rowIndex).
                 drTemp(4) = rowCounter
                 rowCounter += 1
                 drTemp(5) = ""
@@ -86,9 +86,9 @@ Public Class Form2
     ''' row. A type text matching none of the five options adds nothing.
     ''' </summary>
     Private Sub AddFunction_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddFunction.Click
-        Dim r As Integer
+        Dim rowIndex As Integer
         Dim dv, dv1 As DataView
-        Dim IDSearch, EkranX, EkranY, p As Integer
+        Dim IDSearch, EkranX, EkranY, cameraID As Integer
         Dim tmpstr, tmpstr2 As String
         ' Reach in steps from the camera cell. Unclipped, one quarter covers 5+4+3+2+1 = 15 cells.
         Dim colSayi As Integer = 4
@@ -102,18 +102,18 @@ Public Class Form2
             Iterasyon = 0
             nSatir = CInt(TextBox1.Text)
             nSutun = CInt(TextBox2.Text)
-            ' The view is sorted by ID descending. p is 1 with no cameras, otherwise the highest
-            ' existing ID plus one.
+            ' The view is sorted by ID descending. cameraID is 1 with no cameras, otherwise the
+            ' highest existing ID plus one.
             dv1 = New DataView(dtTumKameralar, "", "ID Desc", DataViewRowState.CurrentRows)
             If dv1.Count = 0 Then
-                p = 1
+                cameraID = 1
             Else
-                p = CInt(dv1.Item(0)(2)) + 1
+                cameraID = CInt(dv1.Item(0)(2)) + 1
             End If
             Dim drd As DataRow = dtTumKameralar.NewRow
             drd(0) = nSatir
             drd(1) = nSutun
-            drd(2) = p
+            drd(2) = cameraID
             drd(3) = ComboBox1.Text
             tmpstr = ""
             ' Walks rows upward from nSatir and, on each row, columns from the leftmost in reach
@@ -131,11 +131,11 @@ Public Class Form2
                     IDSearch = (EkranX * 10) + EkranY
                     dv = New DataView(dtFormControls, "ID=" & IDSearch, "", DataViewRowState.CurrentRows)
                     bTempO = DirectCast(dv.Item(0)(2), Button)
-                    r = CInt(dv.Item(0)(4))
+                    rowIndex = CInt(dv.Item(0)(4))
                     bTempO.BackColor = Color.Yellow
                     ' Kameralar collects the IDs of every camera that sees this cell, each
                     ' prefixed with a space.
-                    dtFormControls.Rows(r).Item(5) = dtFormControls.Rows(r).Item(5) + " " + CStr(p)
+                    dtFormControls.Rows(rowIndex).Item(5) = dtFormControls.Rows(rowIndex).Item(5) + " " + CStr(cameraID)
                     tmpstr += " " + CStr(IDSearch)
                     VariableY += 1
                 Loop
@@ -157,9 +157,9 @@ Public Class Form2
                     IDSearch = (EkranX * 10) + EkranY
                     dv = New DataView(dtFormControls, "ID=" & IDSearch, "", DataViewRowState.CurrentRows)
                     bTempO = DirectCast(dv.Item(0)(2), Button)
-                    r = CInt(dv.Item(0)(4))
+                    rowIndex = CInt(dv.Item(0)(4))
                     bTempO.BackColor = Color.Yellow
-                    dtFormControls.Rows(r).Item(5) = dtFormControls.Rows(r).Item(5) + " " + CStr(p)
+                    dtFormControls.Rows(rowIndex).Item(5) = dtFormControls.Rows(rowIndex).Item(5) + " " + CStr(cameraID)
                     VariableY += 1
                     tmpstr += " " + CStr(IDSearch)
                 Loop
@@ -176,14 +176,14 @@ Public Class Form2
             nSutun = CInt(TextBox2.Text)
             dv1 = New DataView(dtTumKameralar, "", "ID Desc", DataViewRowState.CurrentRows)
             If dv1.Count = 0 Then
-                p = 1
+                cameraID = 1
             Else
-                p = CInt(dv1.Item(0)(2)) + 1
+                cameraID = CInt(dv1.Item(0)(2)) + 1
             End If
             Dim dr As DataRow = dtTumKameralar.NewRow
             dr(0) = nSatir
             dr(1) = nSutun
-            dr(2) = p
+            dr(2) = cameraID
             dr(3) = ComboBox1.Text
             tmpstr = ""
             ' Rows and columns both increase. At X=8, Y=0 the walk covers row 8 cols 0..4 and row
@@ -198,9 +198,9 @@ Public Class Form2
                     IDSearch = (EkranX * 10) + EkranY
                     dv = New DataView(dtFormControls, "ID=" & IDSearch, "", DataViewRowState.CurrentRows)
                     bTempO = DirectCast(dv.Item(0)(2), Button)
-                    r = CInt(dv.Item(0)(4))
+                    rowIndex = CInt(dv.Item(0)(4))
                     bTempO.BackColor = Color.Yellow
-                    dtFormControls.Rows(r).Item(5) = dtFormControls.Rows(r).Item(5) + " " + CStr(p)
+                    dtFormControls.Rows(rowIndex).Item(5) = dtFormControls.Rows(rowIndex).Item(5) + " " + CStr(cameraID)
                     VariableY += 1
                     tmpstr += " " + CStr(IDSearch)
                 Loop
@@ -219,14 +219,14 @@ Public Class Form2
             nSutun = CInt(TextBox2.Text)
             dv1 = New DataView(dtTumKameralar, "", "ID Desc", DataViewRowState.CurrentRows)
             If dv1.Count = 0 Then
-                p = 1
+                cameraID = 1
             Else
-                p = CInt(dv1.Item(0)(2)) + 1
+                cameraID = CInt(dv1.Item(0)(2)) + 1
             End If
             Dim drd As DataRow = dtTumKameralar.NewRow
             drd(0) = nSatir
             drd(1) = nSutun
-            drd(2) = p
+            drd(2) = cameraID
             drd(3) = ComboBox1.Text
             tmpstr = ""
             ' Rows decrease toward 0 and columns increase.
@@ -240,9 +240,9 @@ Public Class Form2
                     IDSearch = (EkranX * 10) + EkranY
                     dv = New DataView(dtFormControls, "ID=" & IDSearch, "", DataViewRowState.CurrentRows)
                     bTempO = DirectCast(dv.Item(0)(2), Button)
-                    r = CInt(dv.Item(0)(4))
+                    rowIndex = CInt(dv.Item(0)(4))
                     bTempO.BackColor = Color.Yellow
-                    dtFormControls.Rows(r).Item(5) = dtFormControls.Rows(r).Item(5) + " " + CStr(p)
+                    dtFormControls.Rows(rowIndex).Item(5) = dtFormControls.Rows(rowIndex).Item(5) + " " + CStr(cameraID)
                     VariableY += 1
                     tmpstr += " " + CStr(IDSearch)
                 Loop
@@ -264,14 +264,14 @@ Public Class Form2
             nSutun = CInt(TextBox2.Text)
             dv1 = New DataView(dtTumKameralar, "", "ID Desc", DataViewRowState.CurrentRows)
             If dv1.Count = 0 Then
-                p = 1
+                cameraID = 1
             Else
-                p = CInt(dv1.Item(0)(2)) + 1
+                cameraID = CInt(dv1.Item(0)(2)) + 1
             End If
             Dim drd As DataRow = dtTumKameralar.NewRow
             drd(0) = nSatir
             drd(1) = nSutun
-            drd(2) = p
+            drd(2) = cameraID
             drd(3) = ComboBox1.Text
             tmpstr = ""
             Do While Iterasyon + nSatir <= 9 And Iterasyon <= colSayi And Iterasyon + nSatir >= 0
@@ -286,9 +286,9 @@ Public Class Form2
                     IDSearch = (EkranX * 10) + EkranY
                     dv = New DataView(dtFormControls, "ID=" & IDSearch, "", DataViewRowState.CurrentRows)
                     bTempO = DirectCast(dv.Item(0)(2), Button)
-                    r = CInt(dv.Item(0)(4))
+                    rowIndex = CInt(dv.Item(0)(4))
                     bTempO.BackColor = Color.Yellow
-                    dtFormControls.Rows(r).Item(5) = dtFormControls.Rows(r).Item(5) + " " + CStr(p)
+                    dtFormControls.Rows(rowIndex).Item(5) = dtFormControls.Rows(rowIndex).Item(5) + " " + CStr(cameraID)
                     VariableY -= 1
                     tmpstr += " " + CStr(IDSearch)
                 Loop
@@ -309,14 +309,14 @@ Public Class Form2
             nSutun = CInt(TextBox2.Text)
             dv1 = New DataView(dtTumKameralar, "", "ID Desc", DataViewRowState.CurrentRows)
             If dv1.Count = 0 Then
-                p = 1
+                cameraID = 1
             Else
-                p = CInt(dv1.Item(0)(2)) + 1
+                cameraID = CInt(dv1.Item(0)(2)) + 1
             End If
             Dim drd As DataRow = dtTumKameralar.NewRow
             drd(0) = nSatir
             drd(1) = nSutun
-            drd(2) = p
+            drd(2) = cameraID
             drd(3) = ComboBox1.Text
             tmpstr = ""
             Do While Iterasyon + nSatir <= 9 And Iterasyon <= colSayi And Iterasyon + nSatir >= 0
@@ -330,9 +330,9 @@ Public Class Form2
                     IDSearch = (EkranX * 10) + EkranY
                     dv = New DataView(dtFormControls, "ID=" & IDSearch, "", DataViewRowState.CurrentRows)
                     bTempO = DirectCast(dv.Item(0)(2), Button)
-                    r = CInt(dv.Item(0)(4))
+                    rowIndex = CInt(dv.Item(0)(4))
                     bTempO.BackColor = Color.Yellow
-                    dtFormControls.Rows(r).Item(5) = dtFormControls.Rows(r).Item(5) + " " + CStr(p)
+                    dtFormControls.Rows(rowIndex).Item(5) = dtFormControls.Rows(rowIndex).Item(5) + " " + CStr(cameraID)
                     VariableY -= 1
                     tmpstr += " " + CStr(IDSearch)
                 Loop
