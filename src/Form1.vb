@@ -36,7 +36,6 @@ Public Class Form1
 
         Dim i As Integer
         Dim cc As Integer = Me.Controls.Count - 1
-        Dim j As Integer
         Dim controlname As String
         Dim tempButton As Button
         Dim drFormControl As DataRow
@@ -51,7 +50,6 @@ Public Class Form1
             ' seen here, and any other direct control whose name starts with "b" would fail the
             ' cast below.
             If Mid(controlname, 1, 1) = "b" Then
-                tempButton = New Button
                 tempButton = CType(Me.Controls(i), Button)
                 drFormControl = dtFormControls.NewRow
                 drFormControl.Item(0) = Mid(controlname, 2, 1)
@@ -94,7 +92,6 @@ Public Class Form1
 
         Dim i As Integer
         Dim cc As Integer = Me.Controls.Count - 1
-        Dim j As Integer
         Dim controlname As String
         Dim tempButton As Button
         Dim drFormControl As DataRow
@@ -105,7 +102,6 @@ Public Class Form1
             controlname = Me.Controls(i).Name
 
             If Mid(controlname, 1, 1) = "b" Then
-                tempButton = New Button
                 tempButton = CType(Me.Controls(i), Button)
                 drFormControl = dtFormControls.NewRow
                 drFormControl.Item(0) = Mid(controlname, 2, 1)
@@ -137,7 +133,6 @@ Public Class Form1
         Dim rowIndex As Integer
         Dim cameraID, offsetY As Integer
         Dim cellX, cellY, cellID As Integer
-        Dim cameraCoordinateXString, cameraCoordinateYString, tempObject As String
         Dim cameraCoordinateX, cameraCoordinateY As Integer
 
         Dim radius360, radius90, radius360div2 As Integer
@@ -153,12 +148,10 @@ Public Class Form1
 
         'Camera Type 360
         If ComboBox1.Text = "Camera 360" Then
-            cameraCoordinateXString = TextBox1.Text 'x
-            cameraCoordinateYString = TextBox2.Text 'y
             ' A coordinate outside 0 to 9 stops the loops before any cell is reached, so the
             ' camera row is still added but with an empty cell list.
-            cameraCoordinateX = CInt(cameraCoordinateXString)
-            cameraCoordinateY = CInt(cameraCoordinateYString)
+            cameraCoordinateX = CInt(TextBox1.Text) 'x
+            cameraCoordinateY = CInt(TextBox2.Text) 'y
             offsetX = 0
 
             ' The next ID is the highest existing ID plus one, or 1 when empty. Closed cameras
@@ -193,8 +186,6 @@ Public Class Form1
                     And offsetY = radius360div2 _
                     Or offsetX = radius360div2 _
                     And offsetY = radius360div2 - 1) Then
-                        tempButton = New Button
-                        tempObject = ""
                         cellX = offsetX + cameraCoordinateX
                         cellY = offsetY + cameraCoordinateY
                         cellID = cellY * 10 + cellX
@@ -231,8 +222,6 @@ Public Class Form1
                     And Math.Abs(offsetY) = radius360div2 _
                     Or Math.Abs(offsetX) = radius360div2 _
                     And Math.Abs(offsetY) = radius360div2 - 1) Then
-                        tempButton = New Button
-                        tempObject = ""
                         cellX = offsetX + cameraCoordinateX
                         cellY = offsetY + cameraCoordinateY
                         cellID = cellY * 10 + cellX
@@ -270,8 +259,6 @@ Public Class Form1
                     And Math.Abs(offsetY) = radius360div2 _
                     Or Math.Abs(offsetX) = radius360div2 _
                     And Math.Abs(offsetY) = radius360div2 - 1) Then
-                        tempButton = New Button
-                        tempObject = ""
                         cellX = offsetX + cameraCoordinateX
                         cellY = offsetY + cameraCoordinateY
                         cellID = cellY * 10 + cellX
@@ -307,8 +294,6 @@ Public Class Form1
                     And Math.Abs(offsetY) = radius360div2 _
                     Or Math.Abs(offsetX) = radius360div2 _
                     And Math.Abs(offsetY) = radius360div2 - 1) Then
-                        tempButton = New Button
-                        tempObject = ""
                         cellX = offsetX + cameraCoordinateX
                         cellY = offsetY + cameraCoordinateY
                         cellID = cellY * 10 + cellX
@@ -340,10 +325,8 @@ Public Class Form1
         'Camera Type 90+-
 
         If ComboBox1.Text = "Camera 90+-" Then
-            cameraCoordinateXString = TextBox1.Text 'x
-            cameraCoordinateYString = TextBox2.Text 'y
-            cameraCoordinateX = CInt(cameraCoordinateXString)
-            cameraCoordinateY = CInt(cameraCoordinateYString)
+            cameraCoordinateX = CInt(TextBox1.Text) 'x
+            cameraCoordinateY = CInt(TextBox2.Text) 'y
             offsetX = 0
 
             tempDv2 = New DataView(dtTumKameralar, "", "ID Desc", DataViewRowState.CurrentRows)
@@ -375,8 +358,6 @@ Public Class Form1
                     And offsetY = radius90 _
                     Or offsetX = radius90 _
                     And offsetY = radius90 - 1) Then
-                        tempButton = New Button
-                        tempObject = ""
                         cellX = offsetX + cameraCoordinateX
                         cellY = offsetY + cameraCoordinateY
                         cellID = cellY * 10 + cellX
@@ -402,10 +383,8 @@ Public Class Form1
 
         'Camera Type 90--
         If ComboBox1.Text = "Camera 90--" Then
-            cameraCoordinateXString = TextBox1.Text 'x
-            cameraCoordinateYString = TextBox2.Text 'y
-            cameraCoordinateX = CInt(cameraCoordinateXString)
-            cameraCoordinateY = CInt(cameraCoordinateYString)
+            cameraCoordinateX = CInt(TextBox1.Text) 'x
+            cameraCoordinateY = CInt(TextBox2.Text) 'y
             offsetX = 0
 
             tempDv2 = New DataView(dtTumKameralar, "", "ID Desc", DataViewRowState.CurrentRows)
@@ -435,8 +414,6 @@ Public Class Form1
                     And Math.Abs(offsetY) = radius90 _
                     Or Math.Abs(offsetX) = radius90 _
                     And Math.Abs(offsetY) = radius90 - 1) Then
-                        tempButton = New Button
-                        tempObject = ""
                         cellX = offsetX + cameraCoordinateX
                         cellY = offsetY + cameraCoordinateY
                         cellID = cellY * 10 + cellX
@@ -461,10 +438,8 @@ Public Class Form1
 
         'Camera Type 90++
         If ComboBox1.Text = "Camera 90++" Then
-            cameraCoordinateXString = TextBox1.Text 'x
-            cameraCoordinateYString = TextBox2.Text 'y
-            cameraCoordinateX = CInt(cameraCoordinateXString)
-            cameraCoordinateY = CInt(cameraCoordinateYString)
+            cameraCoordinateX = CInt(TextBox1.Text) 'x
+            cameraCoordinateY = CInt(TextBox2.Text) 'y
             offsetX = 0
 
             tempDv2 = New DataView(dtTumKameralar, "", "ID Desc", DataViewRowState.CurrentRows)
@@ -494,8 +469,6 @@ Public Class Form1
                     And Math.Abs(offsetY) = radius90 _
                     Or Math.Abs(offsetX) = radius90 _
                     And Math.Abs(offsetY) = radius90 - 1) Then
-                        tempButton = New Button
-                        tempObject = ""
                         cellX = offsetX + cameraCoordinateX
                         cellY = offsetY + cameraCoordinateY
                         cellID = cellY * 10 + cellX
@@ -521,10 +494,8 @@ Public Class Form1
 
         'Camera Type 90-+
         If ComboBox1.Text = "Camera 90-+" Then
-            cameraCoordinateXString = TextBox1.Text 'x
-            cameraCoordinateYString = TextBox2.Text 'y
-            cameraCoordinateX = CInt(cameraCoordinateXString)
-            cameraCoordinateY = CInt(cameraCoordinateYString)
+            cameraCoordinateX = CInt(TextBox1.Text) 'x
+            cameraCoordinateY = CInt(TextBox2.Text) 'y
             offsetX = 0
 
             tempDv2 = New DataView(dtTumKameralar, "", "ID Desc", DataViewRowState.CurrentRows)
@@ -554,8 +525,6 @@ Public Class Form1
                     And Math.Abs(offsetY) = radius90 _
                     Or Math.Abs(offsetX) = radius90 _
                     And Math.Abs(offsetY) = radius90 - 1) Then
-                        tempButton = New Button
-                        tempObject = ""
                         cellX = offsetX + cameraCoordinateX
                         cellY = offsetY + cameraCoordinateY
                         cellID = cellY * 10 + cellX
@@ -629,7 +598,6 @@ Public Class Form1
         Dim tempString, paddedID As String
         Dim i As Integer
         Dim cc As Integer = dtFormControls.Rows.Count - 1
-        Dim j As Integer
         Dim tempButton As Button
         ' An empty or non-numeric ID closes nothing.
         If Not IsNumeric(TextBox4.Text) Then Exit Sub
@@ -647,7 +615,6 @@ Public Class Form1
                 tempString = RTrim(tempString)
                 ' No camera is left on this cell, so it goes back to black.
                 If tempString.Length = 0 Then
-                    tempButton = New Button
                     tempButton = dtFormControls.Rows(i)("Obj")
                     tempButton.Text = ""
                     tempButton.ForeColor = Color.Black
@@ -665,7 +632,7 @@ Public Class Form1
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dim EPS As Integer
-        Dim cameraCount, i, j, k, randomID As Integer
+        Dim cameraCount, i, randomID As Integer
         Dim tempString As String
 
         Randomize()

@@ -31,8 +31,7 @@ Public Class Form2
             ' Only the grid buttons have names starting with "b". Any control named that way must
             ' be a Button or the DirectCast throws.
             If Mid(controlname, 1, 1) = "b" Then
-                Dim bTemp As New Button
-                bTemp = DirectCast(Me.Controls.Item(i), Button)
+                Dim bTemp As Button = DirectCast(Me.Controls.Item(i), Button)
                 Dim drTemp As DataRow = dtFormControls.NewRow
                 ' The first digit of the name is the button's screen row and the second is its
                 ' screen column, so "X" holds the row and "Y" the column.
@@ -89,7 +88,7 @@ Public Class Form2
         Dim rowIndex As Integer
         Dim dv, dv1 As DataView
         Dim IDSearch, EkranX, EkranY, cameraID As Integer
-        Dim tmpstr, tmpstr2 As String
+        Dim tmpstr As String
         ' Reach in steps from the camera cell. Unclipped, one quarter covers 5+4+3+2+1 = 15 cells.
         Dim colSayi As Integer = 4
         Dim rowSayi As Integer = 4
@@ -122,8 +121,7 @@ Public Class Form2
             Do While Iterasyon + nSatir <= 9 And Iterasyon <= rowSayi And Iterasyon + nSatir >= 0
                 Dim VariableY As Integer = System.Math.Max(Iterasyon - rowSayi, -nSutun)
                 Do While VariableY <= rowSayi - Iterasyon And VariableY + nSutun <= 9 And VariableY + nSutun >= 0
-                    Dim bTempO As New Button
-                    tmpstr2 = ""
+                    Dim bTempO As Button
                     EkranY = Iterasyon + nSatir
                     EkranX = VariableY + nSutun
                     ' EkranY is the button-name row and EkranX the column. For X=2 and Y=3 this
@@ -150,8 +148,7 @@ Public Class Form2
             Do While Iterasyon + nSatir <= 9 And Iterasyon <= rowSayi And Iterasyon + nSatir >= 0
                 Dim VariableY As Integer = System.Math.Max(System.Math.Abs(Iterasyon) - rowSayi, -nSutun)
                 Do While System.Math.Abs(VariableY) <= rowSayi - System.Math.Abs(Iterasyon) And VariableY + nSutun <= 9 And VariableY + nSutun >= 0
-                    Dim bTempO As New Button
-                    tmpstr2 = ""
+                    Dim bTempO As Button
                     EkranY = Iterasyon + nSatir
                     EkranX = VariableY + nSutun
                     IDSearch = (EkranX * 10) + EkranY
@@ -191,8 +188,7 @@ Public Class Form2
             Do While Iterasyon + nSatir <= 9 And Iterasyon <= colSayi And Iterasyon + nSatir >= 0
                 Dim VariableY As Integer = 0
                 Do While VariableY <= colSayi - Iterasyon And VariableY + nSutun <= 9 And VariableY + nSutun >= 0
-                    Dim bTempO As New Button
-                    tmpstr2 = ""
+                    Dim bTempO As Button
                     EkranY = Iterasyon + nSatir
                     EkranX = VariableY + nSutun
                     IDSearch = (EkranX * 10) + EkranY
@@ -233,8 +229,7 @@ Public Class Form2
             Do While Iterasyon + nSatir <= 9 And Iterasyon <= colSayi And Iterasyon + nSatir >= 0
                 Dim VariableY As Integer = 0
                 Do While System.Math.Abs(VariableY) <= colSayi - System.Math.Abs(Iterasyon) And VariableY + nSutun <= 9 And VariableY + nSutun >= 0
-                    Dim bTempO As New Button
-                    tmpstr2 = ""
+                    Dim bTempO As Button
                     EkranY = Iterasyon + nSatir
                     EkranX = VariableY + nSutun
                     IDSearch = (EkranX * 10) + EkranY
@@ -279,8 +274,7 @@ Public Class Form2
                 ' Rows increase and columns decrease. Abs is needed because VariableY goes
                 ' negative, and VariableY + nSutun >= 0 stops the walk at column 0.
                 Do While System.Math.Abs(VariableY) <= colSayi - Iterasyon And VariableY + nSutun <= 9 And VariableY + nSutun >= 0
-                    Dim bTempO As New Button
-                    tmpstr2 = ""
+                    Dim bTempO As Button
                     EkranY = Iterasyon + nSatir
                     EkranX = VariableY + nSutun
                     IDSearch = (EkranX * 10) + EkranY
@@ -323,8 +317,7 @@ Public Class Form2
                 Dim VariableY As Integer = 0
                 ' Rows and columns both decrease, so both Abs calls are needed.
                 Do While System.Math.Abs(VariableY) <= colSayi - System.Math.Abs(Iterasyon) And VariableY + nSutun <= 9 And VariableY + nSutun >= 0
-                    Dim bTempO As New Button
-                    tmpstr2 = ""
+                    Dim bTempO As Button
                     EkranY = Iterasyon + nSatir
                     EkranX = VariableY + nSutun
                     IDSearch = (EkranX * 10) + EkranY
