@@ -734,13 +734,13 @@ Public Class Form1
             Next
 
             cameraCount = dtTumKameralar.Rows.Count - 1
-            Dim failedCameras As Integer = 0
+            Dim openCameras As Integer = 0
             tempString = ""
             For k = 0 To cameraCount
                 ' Lists the cameras still open, each followed by "-", for example "12-138-".
                 If Trim(dtTumKameralar.Rows(k)("GorduguNoktalar")) <> "" Then
                     tempString = tempString & dtTumKameralar.Rows(k)("ID") & "-"
-                    failedCameras = failedCameras + 1
+                    openCameras = openCameras + 1
                 End If
             Next
             ' dtResults is never cleared, so numbering continues across runs.
@@ -749,7 +749,7 @@ Public Class Form1
 
             drResults.Item(0) = ResultID
             drResults.Item(1) = tempString
-            drResults.Item(2) = failedCameras
+            drResults.Item(2) = openCameras
             dtResults.Rows.Add(drResults)
 
         Next
